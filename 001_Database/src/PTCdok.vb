@@ -151,7 +151,7 @@ Public Class PTCdok
         ' date starts at 1 January and advances one day per row, so the n-th report row is
         ' dated n-1 days after 1 January.
         For Each Zeile In Daten.Daten
-            Arbeitstag.Fill(Daten, DateFilter(Datum.ToString, False), Standardwoche)
+            Arbeitstag.Fill(Daten, DateFilter(Datum, False), Standardwoche)
             Saldo = Saldo + Arbeitstag.Differenz
             With Arbeitstag
                 Bericht = Daten.Reportdaten.NewReportdatenRow

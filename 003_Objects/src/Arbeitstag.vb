@@ -24,7 +24,7 @@ Public Class Arbeitstag
     ''' <summary>
     ''' Stays a fresh default week until Fill replaces it with the week passed in.
     ''' </summary>
-    Dim _Standardwoche As Standardwoche = New Functions.Standardwoche
+    Dim _Standardwoche As Standardwoche = New Standardwoche
     Dim _Autopause As Boolean
     Dim _HasChanges As Boolean = False
     Dim _Debug As Boolean
@@ -232,7 +232,7 @@ Public Class Arbeitstag
         End Set
     End Property
 
-    Public ReadOnly Property Standardwerte() As Functions.Standardwerte
+    Public ReadOnly Property Standardwerte() As Standardwerte
         Get
             ' Matches German weekday names only. Anything else, including an empty name before
             ' Fill, falls to Sunday's values.
