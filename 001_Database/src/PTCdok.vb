@@ -242,7 +242,7 @@ Public Class PTCdok
             Verbindung.Kennwort = _Kennwort
             Verbindung.Debug = _Debug
             'Daten laden
-            Verbindung.LoadDatabase(Daten)
+            If Not Verbindung.LoadDatabase(Daten) Then Return False
             ' These fills must follow LoadDatabase because they read from Daten. Stammdaten
             ' must be filled before the filters below, which use Stammdaten.Jahr.
             Stammdaten.Fill(Daten)

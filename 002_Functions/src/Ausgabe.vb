@@ -12,7 +12,13 @@ Public Module Ausgabe
             Modul & " - " & _
             Text & vbNewLine
 
-        Return False
+        ' Appended to PTC.log in the given folder; a failed write returns False.
+        Try
+            System.IO.File.AppendAllText(MyDBFile("PTC", Pfad, ".log"), Eintrag)
+            Return True
+        Catch ex As Exception
+            Return False
+        End Try
 
     End Function
 
