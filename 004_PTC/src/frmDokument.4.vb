@@ -156,8 +156,9 @@ Partial Public Class frmDokument
         MyDoc.Close()
 
         ' This ends the whole application, including any other open windows such as the year
-        ' overview or the error log.
-        Application.Exit()
+        ' overview or the error log. Application.Exit raises this event again for every open
+        ' form, so it is called only when the close did not come from it.
+        If e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
     End Sub
 
 #End Region
