@@ -78,62 +78,62 @@ Public Class frmProtokoll
          .Columns("Wochentag").Width = intWochentagBreite
          .Columns("Wochentag").DisplayIndex = intWochentag
 
-         .Columns("ALTBeginn").Width = intBeginnBreite
-         .Columns("ALTBeginn").DisplayIndex = intALTBeginn
-         .Columns("ALTBeginn").HeaderText = "Beginn"
+         .Columns("AltBeginn").Width = intBeginnBreite
+         .Columns("AltBeginn").DisplayIndex = intALTBeginn
+         .Columns("AltBeginn").HeaderText = "Beginn"
 
-         .Columns("NEUBeginn").Width = intBeginnBreite
-         .Columns("NEUBeginn").DisplayIndex = intALTBeginn + 1
+         .Columns("NeuBeginn").Width = intBeginnBreite
+         .Columns("NeuBeginn").DisplayIndex = intALTBeginn + 1
          ' The blank header lets the old column's header stand for the whole old/new pair.
-         .Columns("NEUBeginn").HeaderText = ""
+         .Columns("NeuBeginn").HeaderText = ""
 
-         .Columns("ALTEnde").Width = intEndeBreite
-         .Columns("ALTEnde").DisplayIndex = intALTEnde
-         .Columns("ALTEnde").HeaderText = "Ende"
+         .Columns("AltEnde").Width = intEndeBreite
+         .Columns("AltEnde").DisplayIndex = intALTEnde
+         .Columns("AltEnde").HeaderText = "Ende"
 
-         .Columns("NEUEnde").Width = intEndeBreite
-         .Columns("NEUEnde").DisplayIndex = intALTEnde + 1
-         .Columns("NEUEnde").HeaderText = ""
+         .Columns("NeuEnde").Width = intEndeBreite
+         .Columns("NeuEnde").DisplayIndex = intALTEnde + 1
+         .Columns("NeuEnde").HeaderText = ""
 
-         .Columns("ALTPause").Width = intPauseBreite
-         .Columns("ALTPause").DisplayIndex = intALTPause
-         .Columns("ALTPause").HeaderText = "Pause"
+         .Columns("AltPause").Width = intPauseBreite
+         .Columns("AltPause").DisplayIndex = intALTPause
+         .Columns("AltPause").HeaderText = "Pause"
 
-         .Columns("NEUPause").Width = intPauseBreite
-         .Columns("NEUPause").DisplayIndex = intALTPause + 1
-         .Columns("NEUPause").HeaderText = ""
+         .Columns("NeuPause").Width = intPauseBreite
+         .Columns("NeuPause").DisplayIndex = intALTPause + 1
+         .Columns("NeuPause").HeaderText = ""
 
-         .Columns("ALTKorrektur").Width = intKorrekturBreite
-         .Columns("ALTKorrektur").DisplayIndex = intALTKorrektur
-         .Columns("ALTKorrektur").HeaderText = "Korrektur"
+         .Columns("AltKorrektur").Width = intKorrekturBreite
+         .Columns("AltKorrektur").DisplayIndex = intALTKorrektur
+         .Columns("AltKorrektur").HeaderText = "Korrektur"
 
-         .Columns("NEUKorrektur").Width = intKorrekturBreite
-         .Columns("NEUKorrektur").DisplayIndex = intALTKorrektur + 1
-         .Columns("NEUKorrektur").HeaderText = ""
+         .Columns("NeuKorrektur").Width = intKorrekturBreite
+         .Columns("NeuKorrektur").DisplayIndex = intALTKorrektur + 1
+         .Columns("NeuKorrektur").HeaderText = ""
 
-         .Columns("ALTFaktor").Width = intFaktorBreite
-         .Columns("ALTFaktor").DisplayIndex = intALTFaktor
-         .Columns("ALTFaktor").HeaderText = "Faktor"
+         .Columns("AltFaktor").Width = intFaktorBreite
+         .Columns("AltFaktor").DisplayIndex = intALTFaktor
+         .Columns("AltFaktor").HeaderText = "Faktor"
 
-         .Columns("NEUFaktor").Width = intFaktorBreite
-         .Columns("NEUFaktor").DisplayIndex = intALTFaktor + 1
-         .Columns("NEUFaktor").HeaderText = ""
+         .Columns("NeuFaktor").Width = intFaktorBreite
+         .Columns("NeuFaktor").DisplayIndex = intALTFaktor + 1
+         .Columns("NeuFaktor").HeaderText = ""
 
-         .Columns("ALTFunktion").Width = intFunktionBreite
-         .Columns("ALTFunktion").DisplayIndex = intALTFunktion
-         .Columns("ALTFunktion").HeaderText = "Funktion"
+         .Columns("AltFunktion").Width = intFunktionBreite
+         .Columns("AltFunktion").DisplayIndex = intALTFunktion
+         .Columns("AltFunktion").HeaderText = "Funktion"
 
-         .Columns("NEUFunktion").Width = intFunktionBreite
-         .Columns("NEUFunktion").DisplayIndex = intALTFunktion + 1
-         .Columns("NEUFunktion").HeaderText = ""
+         .Columns("NeuFunktion").Width = intFunktionBreite
+         .Columns("NeuFunktion").DisplayIndex = intALTFunktion + 1
+         .Columns("NeuFunktion").HeaderText = ""
 
-         .Columns("ALTBemerkung").Width = intBemerkungBreite
-         .Columns("ALTBemerkung").DisplayIndex = intALTBemerkung
-         .Columns("ALTBemerkung").HeaderText = "Bemerkung"
+         .Columns("AltBemerkung").Width = intBemerkungBreite
+         .Columns("AltBemerkung").DisplayIndex = intALTBemerkung
+         .Columns("AltBemerkung").HeaderText = "Bemerkung"
 
-         .Columns("NEUBemerkung").Width = intBemerkungBreite
-         .Columns("NEUBemerkung").DisplayIndex = intALTBemerkung + 1
-         .Columns("NEUBemerkung").HeaderText = ""
+         .Columns("NeuBemerkung").Width = intBemerkungBreite
+         .Columns("NeuBemerkung").DisplayIndex = intALTBemerkung + 1
+         .Columns("NeuBemerkung").HeaderText = ""
       End With
 
    End Sub
