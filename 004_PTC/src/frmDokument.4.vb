@@ -38,7 +38,8 @@ Partial Public Class frmDokument
     Private Function ErrorCheck() As String
         Dim err As Boolean = False
         Dim meldung As String = "Ergebnis der Eingabeüberprüfung:" & vbNewLine
-        For Each ctrl As Windows.Forms.Control In BearbeitenPanel.Controls
+        ' Über eine Kopie: unter Mono fügt GetError dem Panel je Feld ein Symbol-Steuerelement an.
+        For Each ctrl As Windows.Forms.Control In New ArrayList(BearbeitenPanel.Controls)
             ' GetError returns an empty string when there is no error. In VB an empty string
             ' compares equal to Nothing, so those controls are skipped.
             If Not ErrorProvider.GetError(ctrl) = Nothing Then

@@ -70,8 +70,14 @@ Partial Public Class frmDokument
         MeinArbeitstag.Autopause = MeineOptionen.Autopause
         MeinArbeitstag.Fill(MyDoc.Daten, DateFilter(CDate(Datum), False), MyDoc.Standardwoche)
 
+        ArbeitstagAnzeigen()
+        lblTagesdatum.Text = MeinArbeitstag.Wochentag & ", " & MeinArbeitstag.Datum
+    End Sub
+
+    '' Zeigt MeinArbeitstag in den Feldern an, ohne den Tag neu zu lesen.
+    Private Sub ArbeitstagAnzeigen()
         ' Die Funktion wird zuerst gesetzt: ihr SelectedIndexChanged trägt Standardwerte ein,
-        ' die von den gespeicherten Werten des Tages darunter überschrieben werden.
+        ' die von den Werten des Tages darunter überschrieben werden.
         cbxFunktion.SelectedItem = GetFunktion(MeinArbeitstag.Funktion)
         txtBeginn.Text = MeinArbeitstag.Beginn
         txtEnde.Text = MeinArbeitstag.Ende
@@ -82,9 +88,8 @@ Partial Public Class frmDokument
         txtSoll.Text = MeinArbeitstag.Soll
         txtIst.Text = MeinArbeitstag.Ist
         txtDifferenz.Text = MeinArbeitstag.Differenz
-        lblTagesdatum.Text = MeinArbeitstag.Wochentag & ", " & MeinArbeitstag.Datum
 
-        ' Die angezeigten Werte sind gespeichert, Fehler eines anderen Tages gelten nicht mehr.
+        ' Die angezeigten Werte sind die des Tages, Fehler früherer Eingaben gelten nicht mehr.
         ErrorProvider.Clear()
     End Sub
 

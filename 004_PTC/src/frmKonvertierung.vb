@@ -30,7 +30,7 @@ Public Class frmKonvertierung
     Private Function ErrorCheck() As String
         Dim errorvorhanden As Boolean = False
         Dim Rueckgabe As String = "Ergebnis der Eingabeüberprüfung:" + vbCrLf
-        For Each mycontrol As Windows.Forms.Control In MyContentPanel.Controls
+        For Each mycontrol As Windows.Forms.Control In New ArrayList(MyContentPanel.Controls)
             ' Only errors already set by Textfelder_Validating count; the text is not re-read
             ' here.
             If MyErrorProvider.GetError(mycontrol) <> Nothing Then

@@ -194,7 +194,8 @@ Partial Public Class frmNeu
         Dim strFehler As String = "Ergebnis der Eingabeüberprüfung:" & vbNewLine
 
         'Prüfen auf Fehler in allen Bereichen
-        For Each ctrl As Windows.Forms.Control In Me.MyContentPanel1.Controls
+        ' Über Kopien: unter Mono fügt GetError dem Panel je Feld ein Symbol-Steuerelement an.
+        For Each ctrl As Windows.Forms.Control In New ArrayList(Me.MyContentPanel1.Controls)
             ' Only direct children of the panel are read, so deeper nested controls are not
             ' listed. GetError returns "" for no error, which the <> Nothing test treats as no
             ' error.
@@ -206,14 +207,14 @@ Partial Public Class frmNeu
             End If
         Next
 
-        For Each ctrl As Windows.Forms.Control In Me.MyContentPanel3.Controls
+        For Each ctrl As Windows.Forms.Control In New ArrayList(Me.MyContentPanel3.Controls)
             If Me.MyErrorProvider.GetError(ctrl) <> Nothing Then
                 strFehler = strFehler & ctrl.Tag & " - " & MyErrorProvider.GetError(ctrl) & vbNewLine
                 Fehler = True
             End If
         Next
 
-        For Each ctrl As Windows.Forms.Control In Me.TableLayoutPanel2.Controls
+        For Each ctrl As Windows.Forms.Control In New ArrayList(Me.TableLayoutPanel2.Controls)
             If Me.MyErrorProvider.GetError(ctrl) <> Nothing Then
                 strFehler = strFehler & ctrl.Tag & " - " & MyErrorProvider.GetError(ctrl) & vbNewLine
                 Fehler = True
