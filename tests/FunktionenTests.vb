@@ -1,5 +1,8 @@
 Imports Functions
 
+' Mono's Windows Forms is not thread-safe: tests that create controls must not run in parallel.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Public Class FunktionenTests
 
     <Fact>
