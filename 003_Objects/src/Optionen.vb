@@ -170,7 +170,8 @@ Public Class Optionen
             End If
 
             With Dokument
-                .Tables("Optionen").Rows(0).Item("Standarddokument") = Me.Standarddokument
+                ' Ohne Standarddokument "" statt DBNull: Fill liest die Zeile sonst nicht zurück.
+                .Tables("Optionen").Rows(0).Item("Standarddokument") = If(Me.Standarddokument, "")
                 .Tables("Optionen").Rows(0).Item("Startaktion") = Me.Startaktion
                 .Tables("Optionen").Rows(0).Item("Vollbild") = Me.Vollbild
                 .Tables("Optionen").Rows(0).Item("ToolTip") = Me.ToolTip

@@ -20,6 +20,9 @@ Partial Public Class frmDokument
             Case "Übersicht"
                 ' Wie beim Start mit der Übersicht: Saldo auch als Uhrzeit.
                 btnÜberstunden.Text = "Überstundensaldo: " & MyDoc.Übersicht.Saldo & " Stunden - dies entspricht " & Functions.Allgemein.Uhrzeit(MyDoc.Übersicht.Saldo)
+                ' Urlaub und Fehltage wie in RefreshData, nach Buchungen in Zeitraum oder Bearbeiten.
+                btnUrlaub.Text = MyDoc.Übersicht.UrlaubText
+                btnFehltage.Text = "Fehltage: " & MyDoc.Übersicht.Fehltage & " Tage"
             Case "Bearbeiten"
                 ' Der angezeigte Tag wird geschrieben und der Tag des Kalenders angezeigt,
                 ' so öffnen Jahresübersicht und Fehlerprotokoll einen Tag.
