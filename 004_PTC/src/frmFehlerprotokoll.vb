@@ -19,6 +19,8 @@ Public Class frmFehlerprotokoll
         Dim imgCol As New DataGridViewImageColumn()
 
         StandardToolTip.Active = frmDokument.MeineOptionen.ToolTip
+        ' Mono rechnet den Innenabstand nicht in die Zeilenhöhe ein und zeichnet dann keinen Text.
+        DGVFehlerprotokoll.DefaultCellStyle.Padding = Padding.Empty
         ' Binding creates the columns whose names are looked up below, so it must come before any
         ' Columns("...") access.
         DGVFehlerprotokoll.DataSource = MeinFehlerprotokoll.Gesamt
