@@ -96,7 +96,8 @@ Partial Public Class frmDokument
     '' Übernimmt die Felder des Bearbeiten-Panels in MeinArbeitstag und
     '' schreibt den Tag mit Protokolleintrag in das Dokument.
     Private Sub SetArbeitstag()
-        If MyDoc.Geladen = False Then Exit Sub
+        ' Ohne Dokument oder bevor ein Tag angezeigt wurde, gibt es keinen Tag zu schreiben.
+        If MyDoc.Geladen = False Or MeinArbeitstag.Datum = Nothing Then Exit Sub
 
         If ErrorCheck() <> "keine Fehler" Then
             MsgBox(ErrorCheck() & "Der Tag " & MeinArbeitstag.Datum & " wurde nicht übernommen.", MsgBoxStyle.Critical)
