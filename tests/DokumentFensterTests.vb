@@ -27,27 +27,22 @@ Public Class DokumentFensterTests
         Next
     End Sub
 
-    ''' <summary>Bearbeiten: ein in den Feldern geänderter Tag wird beim Tageswechsel über den Kalender
-    ''' mit seiner Protokollzeile geschrieben, danach zeigen die Felder den gewählten Tag.</summary>
+    ''' <summary>Bearbeiten: ein nur angezeigter Tag bleibt ungeändert; ein in den Feldern
+    ''' geänderter Tag wird beim Tageswechsel mit seiner Protokollzeile geschrieben, danach zeigen
+    ''' die Felder den gewählten Tag.</summary>
     <Fact>
     Public Sub TageswechselSchreibtDenBearbeitetenTag()
-        Dim Pfad As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid.ToString)).FullName
-        Assert.True(New Database.PTCdok().Create("Dok", Pfad, "geheim", New Objects.Stammdaten With {.Nachname = "Muster", .Vorname = "", .Personalnummer = "", .Firma = "", .Abteilung = "", .Jahr = 2024}, New Objects.Standardwoche))
-        Using Fenster As New frmDokument
-            Dim Feld = Function(Name As String) Fenster.Controls.Find(Name, True).Single
-            Dim Kalender As proControls.proCalendar = Feld("ProCalendar")
-            ' Wie beim Start: die Felder sind schon einmal gefüllt, bevor ein Dokument geladen ist.
-            Kalender.SetDate(#3/3/2024#)
-            Assert.True(Fenster.MyDoc.Load("Dok", Pfad, "geheim"))
-            Kalender.SetDate(#3/4/2024#)
-            Feld("txtBeginn").Text = "07:30" : Feld("txtEnde").Text = "17:00" : Feld("txtBemerkung").Text = "Messe"
+        Dim Fenster As frmDokument = Hauptfenster()
+        Klick(Feld(Fenster, "btnBearbeiten"))
+        Assert.False(Fenster.MyDoc.Daten.HasChanges)
 
-            Kalender.SetDate(#3/5/2024#)
-            Dim Zeile As DataRow = Fenster.MyDoc.Daten.Tables("Daten").Select(Functions.Allgemein.DateFilter(#3/4/2024#, False)).Single
-            Assert.Equal({"07:30", "17:00", "Messe"}, {Zeile("Beginn"), Zeile("Ende"), Zeile("Bemerkung")})
-            Assert.Equal("Messe", Fenster.MyDoc.Daten.Tables("Protokoll").Rows.Cast(Of DataRow).Single()("NeuBemerkung"))
-            Assert.Equal({"Dienstag, 05.03.2024", ""}, {Feld("lblTagesdatum").Text, Feld("txtBeginn").Text})
-        End Using
+        Feld(Fenster, "ProCalendar").SetDate(#3/4/2024#)
+        Feld(Fenster, "txtBeginn").Text = "07:30" : Feld(Fenster, "txtEnde").Text = "17:00" : Feld(Fenster, "txtBemerkung").Text = "Messe"
+        Feld(Fenster, "ProCalendar").SetDate(#3/5/2024#)
+        Dim Zeile As DataRow = Fenster.MyDoc.Daten.Tables("Daten").Select(Functions.Allgemein.DateFilter(#3/4/2024#, False)).Single
+        Assert.Equal({"07:30", "17:00", "Messe"}, {Zeile("Beginn"), Zeile("Ende"), Zeile("Bemerkung")})
+        Assert.Equal("Messe", Fenster.MyDoc.Daten.Tables("Protokoll").Rows.Cast(Of DataRow).Single()("NeuBemerkung"))
+        Assert.Equal({"Dienstag, 05.03.2024", ""}, {Feld(Fenster, "lblTagesdatum").Text, Feld(Fenster, "txtBeginn").Text})
     End Sub
 
 End Class
