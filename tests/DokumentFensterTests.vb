@@ -45,4 +45,17 @@ Public Class DokumentFensterTests
         Assert.Equal({"Dienstag, 05.03.2024", ""}, {Feld(Fenster, "lblTagesdatum").Text, Feld(Fenster, "txtBeginn").Text})
     End Sub
 
+    ''' <summary>Ein in Bearbeiten geänderter Tag steht nach einem Klick auf Übersicht in den
+    ''' Daten der Monatslisten und im Überstundensaldo.</summary>
+    <Fact>
+    Public Sub ÜbersichtZeigtDenBearbeitetenTag()
+        Dim Fenster As frmDokument = Hauptfenster()
+        Klick(Feld(Fenster, "btnBearbeiten"))
+        Feld(Fenster, "ProCalendar").SetDate(#3/4/2024#)
+        Feld(Fenster, "txtBeginn").Text = "07:30" : Feld(Fenster, "txtEnde").Text = "17:00"
+        Klick(Feld(Fenster, "btnÜbersicht"))
+        Assert.Equal("07:30", Fenster.MyDoc.Daten.Tables("Daten").Select(Functions.Allgemein.DateFilter(#3/4/2024#, False)).Single()("Beginn"))
+        Assert.StartsWith("Überstundensaldo: 11,5 Stunden", Feld(Fenster, "btnÜberstunden").Text)
+    End Sub
+
 End Class

@@ -3,14 +3,18 @@ Imports PTC
 
 Public Class ExtrasTests
 
-    ''' <summary>Änderungsprotokoll: der Kalender zeigt die Änderungen eines Tages, und Drucken
-    ''' (Tagesbericht für den Tag des Kalenders) listet nur dessen Protokollzeilen.</summary>
+    ''' <summary>Änderungsprotokoll, geöffnet wie btnÄnderungsprotokoll auf ein Dokument eines
+    ''' anderen Jahres: der Kalender zeigt die Änderungen eines Tages, und Drucken (Tagesbericht
+    ''' für den Tag des Kalenders) listet nur dessen Protokollzeilen.</summary>
     <Fact>
     Public Sub ÄnderungsprotokollUndTagesberichtZeigenDenGewähltenTag()
-        Dim Dok As PTCdok = Hauptfenster().MyDoc
+        Dim Fenster As frmDokument = Hauptfenster()
+        Dim Dok As PTCdok = Fenster.MyDoc
         Erfassen(Dok, #3/4/2024#, "07:30", "17:00")
         Erfassen(Dok, #3/5/2024#, "06:00", "19:30")
         Using Protokoll As New frmProtokoll
+            Feld(Protokoll, "MyKalender").MinDate = Feld(Fenster, "ProCalendar").MinDate
+            Feld(Protokoll, "MyKalender").MaxDate = Feld(Fenster, "ProCalendar").MaxDate ' verschiebt die Auswahl vor Load
             Protokoll.Show()
             Dim Kalender As MonthCalendar = Feld(Protokoll, "MyKalender")
             Kalender.SetDate(#3/4/2024#)
@@ -50,6 +54,22 @@ Public Class ExtrasTests
             Liste.CurrentCell = Liste.Rows(0).Cells("Datum")
             GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Liste, {New DataGridViewCellEventArgs(0, 0)})
             Assert.Equal("Dienstag, 02.01.2024", Feld(Fenster, "lblTagesdatum").Text)
+        End Using
+    End Sub
+
+    ''' <summary>Daten prüfen nach Dokument öffnen: die Optionen, die Close leert, stehen wieder im
+    ''' Dokument, und die Prüfung listet die Einträge des neu geöffneten Dokuments.</summary>
+    <Fact>
+    Public Sub FehlerprotokollNachDokumentÖffnen()
+        Dim Fenster As frmDokument = Hauptfenster()
+        Fenster.MeineOptionen.Update(Fenster.MyDoc.Daten) ' wie Start
+        ' Inhaber "-" wie ein Dokument des Assistenten ohne Lizenzdatei, so besteht es LizenzCheck.
+        Fenster.MyDoc.Daten.Stammdaten.Rows(0)("Nachname") = "-" : Assert.True(Fenster.MyDoc.Save())
+        GetType(frmDokument).GetMethod("DokumentLaden", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Fenster, {"Dok", Fenster.MyDoc.Pfad, Kennwort})
+        Assert.Equal(1, Fenster.MyDoc.Daten.Optionen.Count) : Assert.False(Fenster.MyDoc.Daten.HasChanges)
+        Using Prüfung As New frmFehlerprotokoll
+            Prüfung.Show()
+            Assert.Equal("Fehlerprotokoll - 262 Fehler / 0 Warnungen / 0 Meldungen", Prüfung.Text)
         End Using
     End Sub
 

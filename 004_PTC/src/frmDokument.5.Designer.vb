@@ -780,7 +780,7 @@ Partial Class frmDokument
         Me.btnUrlaub.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btnUrlaub.Location = New System.Drawing.Point(10, 38)
         Me.btnUrlaub.Name = "btnUrlaub"
-        Me.btnUrlaub.Size = New System.Drawing.Size(400, 30)
+        Me.btnUrlaub.Size = New System.Drawing.Size(540, 30)
         Me.btnUrlaub.TabIndex = 1
         Me.btnUrlaub.Text = "Urlaub:"
         Me.btnUrlaub.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -794,9 +794,9 @@ Partial Class frmDokument
         Me.btnFehltage.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnFehltage.Image = My.Resources.Resources.bottle_of_pills
         Me.btnFehltage.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.btnFehltage.Location = New System.Drawing.Point(420, 38)
+        Me.btnFehltage.Location = New System.Drawing.Point(560, 38)
         Me.btnFehltage.Name = "btnFehltage"
-        Me.btnFehltage.Size = New System.Drawing.Size(400, 30)
+        Me.btnFehltage.Size = New System.Drawing.Size(265, 30)
         Me.btnFehltage.TabIndex = 2
         Me.btnFehltage.Text = "Fehltage:"
         Me.btnFehltage.TextAlign = System.Drawing.ContentAlignment.MiddleLeft

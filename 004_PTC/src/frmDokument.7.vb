@@ -7,6 +7,8 @@ Partial Public Class frmDokument
     '' Macht den geklickten Menübutton aktiv, alle anderen inaktiv,
     '' und zeigt das Inhaltspanel des Menüs an.
     Private Sub Menü_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDatei.Click, btnÜbersicht.Click, btnBearbeiten.Click, btnOptionen.Click, btnExtras.Click, btnEnde.Click
+        ' Der angezeigte Tag wird geschrieben, so sehen Übersicht, Berichte und Extras die Eingaben.
+        SetArbeitstag()
         For Each btn In MeinMenü
             btn.Tag = ""
             btn.BackgroundImage = My.Resources.btnnormal
@@ -24,9 +26,8 @@ Partial Public Class frmDokument
                 btnUrlaub.Text = MyDoc.Übersicht.UrlaubText
                 btnFehltage.Text = "Fehltage: " & MyDoc.Übersicht.Fehltage & " Tage"
             Case "Bearbeiten"
-                ' Der angezeigte Tag wird geschrieben und der Tag des Kalenders angezeigt,
-                ' so öffnen Jahresübersicht und Fehlerprotokoll einen Tag.
-                SetArbeitstag()
+                ' Der Tag des Kalenders wird angezeigt, so öffnen Jahresübersicht und
+                ' Fehlerprotokoll einen Tag.
                 GetArbeitstag(ProCalendar.GetDatum.ToString.Substring(0, 10))
         End Select
     End Sub
@@ -36,7 +37,7 @@ Partial Public Class frmDokument
     '' Startet den Assistenten für ein neues Dokument.
     Private Sub btnNeu_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnNeu.Click
         Dim frm As New frmNeu
-        frm.ShowDialog()
+        If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then DokumentLaden(frm.txtDatenbank.Text, MyDBFile("", frm.txtSpeicherort.Text, ""), frm.txtKennwort.Text)
     End Sub
 
     '' Öffnet ein Dokument nach Auswahl der Datei und Eingabe des Kennworts.
@@ -49,11 +50,15 @@ Partial Public Class frmDokument
         Dim myLoginForm As New frmKennwort
         If myLoginForm.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
 
-        ' Das offene Dokument wird mit seinem Tag geschlossen (Frage nach dem Speichern).
-        SetArbeitstag()
-        MyDoc.Close()
+        DokumentLaden(Dateiname(OpenFileDialog.FileName), Dateipfad(OpenFileDialog.FileName), myLoginForm.txtKennwort.Text)
+    End Sub
 
-        If MyDoc.Load(Dateiname(OpenFileDialog.FileName), Dateipfad(OpenFileDialog.FileName), myLoginForm.txtKennwort.Text) = False Then
+    '' Schließt das offene Dokument und lädt das angegebene (Öffnen, neues Dokument).
+    Private Sub DokumentLaden(ByVal Datenbank As String, ByVal Pfad As String, ByVal Kennwort As String)
+        ' Das offene Dokument wird mit seinem Tag geschlossen (Frage nach dem Speichern).
+        btnSchliessen_Click(Nothing, Nothing)
+
+        If MyDoc.Load(Datenbank, Pfad, Kennwort) = False Then
             MsgBox("Das Dokument konnte nicht geladen werden.", MsgBoxStyle.Critical)
         ElseIf LizenzCheck() = False Then
             MsgBox("Das Dokument konnte nicht geladen werden.", MsgBoxStyle.Critical)
@@ -75,8 +80,10 @@ Partial Public Class frmDokument
     '' Schreibt den aktuellen Tag und schließt das Dokument.
     Private Sub btnSchliessen_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSchliessen.Click
         SetArbeitstag()
-        ' Close fragt bei ungespeicherten Änderungen nach dem Speichern.
+        ' Close fragt bei ungespeicherten Änderungen nach dem Speichern und leert auch die
+        ' Optionen, die wie beim Start wieder im Dokument stehen.
         MyDoc.Close()
+        MeineOptionen.Update(MyDoc.Daten)
         RefreshData()
     End Sub
 

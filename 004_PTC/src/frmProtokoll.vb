@@ -159,6 +159,9 @@ Public Class frmProtokoll
    End Sub
 
    Private Sub MyKalender_DateChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DateRangeEventArgs) Handles MyKalender.DateChanged
+      ' Vor Load (MinDate und MaxDate des Aufrufers verschieben die Auswahl) ist nichts gebunden;
+      ' Load filtert dann nach dem gewählten Tag.
+      If BSProtokoll.DataSource Is Nothing Then Exit Sub
       ' Filter and sort must match those set in Load, or a date change would show the log
       ' differently from the first view.
       BSProtokoll.Filter = Allgemein.DateFilter(CDate(Me.MyKalender.SelectionRange.Start.Date.ToString.Substring(0, 10)), False)
