@@ -55,8 +55,7 @@ Partial Public Class frmDokument
 
     '' Schließt das offene Dokument und lädt das angegebene (Öffnen, neues Dokument).
     Private Sub DokumentLaden(ByVal Datenbank As String, ByVal Pfad As String, ByVal Kennwort As String)
-        ' Das offene Dokument wird mit seinem Tag geschlossen (Frage nach dem Speichern).
-        btnSchliessen_Click(Nothing, Nothing)
+        DokumentSchliessen()
 
         If MyDoc.Load(Datenbank, Pfad, Kennwort) = False Then
             MsgBox("Das Dokument konnte nicht geladen werden.", MsgBoxStyle.Critical)
@@ -79,12 +78,17 @@ Partial Public Class frmDokument
 
     '' Schreibt den aktuellen Tag und schließt das Dokument.
     Private Sub btnSchliessen_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSchliessen.Click
+        DokumentSchliessen()
+        RefreshData()
+    End Sub
+
+    '' Schließt das offene Dokument mit seinem Tag (Schließen, Öffnen, neues Dokument).
+    Private Sub DokumentSchliessen()
         SetArbeitstag()
         ' Close fragt bei ungespeicherten Änderungen nach dem Speichern und leert auch die
         ' Optionen, die wie beim Start wieder im Dokument stehen.
         MyDoc.Close()
         MeineOptionen.Update(MyDoc.Daten)
-        RefreshData()
     End Sub
 
     '' Exportiert die Tabelle des Buttons (Daten, Stammdaten, Standardwerte) als XML-Datei.
