@@ -58,4 +58,15 @@ Public Class DokumentFensterTests
         Assert.StartsWith("Überstundensaldo: 11,5 Stunden", Feld(Fenster, "btnÜberstunden").Text)
     End Sub
 
+    ''' <summary>Kontextmenü der Monatslisten ohne gewählte Zeile: der zuvor gewählte Tag bleibt.</summary>
+    <Fact>
+    Public Sub KontextmenüOhneZeileÄndertKeinenTag()
+        Dim Fenster As frmDokument = Hauptfenster()
+        Erfassen(Fenster.MyDoc, #3/4/2024#, "07:30", "17:00") : Fenster.MyDoc.Daten.AcceptChanges()
+        Fenster.AktuellerArbeitstag.Fill(Fenster.MyDoc.Daten, Functions.Allgemein.DateFilter(#3/4/2024#, False), Fenster.MyDoc.Standardwoche)
+        CType(Feld(Fenster, "ÜbersichtsTab").SelectedTab.Controls(0), DataGridView).CurrentCell = Nothing
+        GetType(frmDokument).GetMethod("LöschenAktuellerArbeitstag_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Fenster, {Nothing, EventArgs.Empty})
+        Assert.False(Fenster.MyDoc.Daten.HasChanges)
+    End Sub
+
 End Class

@@ -10,6 +10,7 @@ Public Class DokumentTests
         Assert.Equal(1, Dok.Daten.Stammdaten.Count)
         Assert.Equal(7, Dok.Daten.Standardwerte.Count)
         Assert.Equal(2024, Dok.Stammdaten.Jahr)
+        Assert.Equal(2024, Dok.Jahr)
         Assert.Equal("08:00", Dok.Standardwoche.Freitag.Beginn)
         ' 6. Januar 2024 ist ein Samstag, dann Sonntag und Montag.
         Dim Tage() As DataRow = Dok.Daten.Daten.Select("Datum >= #01.06.2024# AND Datum <= #01.08.2024#", "Datum")
@@ -78,6 +79,9 @@ Public Class DokumentTests
         For i As Integer = 0 To 6
             Assert.Equal(Dok.Daten.Standardwerte(i).ItemArray, Neu.Daten.Standardwerte(i).ItemArray)
         Next
+        ' Ohne Datei bleiben die Zeilen.
+        Assert.False(Neu.ImportXML("Standardwerte", NeuerOrdner()))
+        Assert.Equal(7, Neu.Daten.Standardwerte.Count)
     End Sub
 
 End Class

@@ -55,6 +55,9 @@ Public Class ExtrasTests
             GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Liste, {New DataGridViewCellEventArgs(0, 0)})
             Assert.Equal("Dienstag, 02.01.2024", Feld(Fenster, "lblTagesdatum").Text)
         End Using
+        Using Leer As New frmFehlerprotokoll ' nicht geladen: keine Einträge; Doppelklick auf den Spaltenkopf
+            GetType(frmFehlerprotokoll).GetMethod("DGVFehlerprotokoll_CellContentDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Leer, {Feld(Leer, "DGVFehlerprotokoll"), New DataGridViewCellEventArgs(0, -1)})
+        End Using
     End Sub
 
     ''' <summary>Daten prüfen nach Dokument öffnen: die Optionen, die Close leert, stehen wieder im

@@ -27,6 +27,9 @@ Public Class FunktionenTests
         Dim Treffer As DataRow() = Tabelle.Select(Allgemein.DateFilter(New Date(2024, 3, 5), False))
         Assert.Equal(New Date(2024, 3, 5), Treffer.Single()("Datum"))
         Assert.Equal(65, Tabelle.Select(Allgemein.DateFilter(New Date(2024, 3, 5), True)).Length)
+        ' Eine Uhrzeit am letzten Tag gehört noch zum Monat.
+        Tabelle.Rows.Add(New Date(2024, 1, 31, 12, 0, 0))
+        Assert.Equal(32, Tabelle.Select(Allgemein.DateFilter("2024", "Januar")).Length)
     End Sub
 
     Private Function Taste(ByVal Feld As TextBox, ByVal Zeichen As Char, ByVal Typ As String) As Boolean

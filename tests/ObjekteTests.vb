@@ -34,4 +34,38 @@ Public Class ArbeitstagTests
         Assert.Equal(Differenz, Tag.Differenz)
     End Sub
 
+    <Fact>
+    Public Sub UpdateMitUngültigerUhrzeitLässtDieZeileUnverändert()
+        Dim Dokument As New Database.MyDataSet
+        Dim Zeile = Dokument.Daten.AddDatenRow(New Date(2024, 3, 4), "Montag", "08:00", "16:00", 0, "-", "", 0.5, 1, 0)
+        Dokument.AcceptChanges()
+        Dim Tag As New Objects.Arbeitstag
+        Tag.Fill(Dokument, Functions.Allgemein.DateFilter(New Date(2024, 3, 4), False), New Objects.Standardwoche)
+        Tag.Beginn = "8 Uhr"
+        Assert.False(Tag.Update(Dokument, Functions.Allgemein.DateFilter(New Date(2024, 3, 4), False)))
+        Assert.Equal("08:00", Zeile("Beginn"))
+        Assert.False(Dokument.HasChanges)
+    End Sub
+
+End Class
+
+Public Class ÜbersichtTests
+
+    <Fact>
+    Public Sub SaldoMitÜberstundenUndStichtag()
+        Dim Dokument As New Database.MyDataSet
+        Dim Stamm = Dokument.Stammdaten.NewStammdatenRow
+        Stamm.Überstunden = 10
+        Dokument.Stammdaten.AddStammdatenRow(Stamm)
+        Dim Übersicht As New Objects.Übersicht
+        Übersicht.Fill(Dokument)
+        ' Noch keine Tage: nur die Überstunden aus dem Vorjahr.
+        Assert.Equal(10, Übersicht.Saldo)
+        Dokument.Daten.AddDatenRow(New Date(2024, 3, 4), "Montag", "", "", 0, "-", "", 0, 1, 1.5)
+        Dokument.Daten.AddDatenRow(New Date(2024, 3, 5), "Dienstag", "", "", 0, "-", "", 0, 1, -0.5)
+        Assert.Equal(11, Übersicht.Saldo)
+        Assert.Equal(11.5, Übersicht.StichtagsSaldo(New Date(2024, 3, 4)))
+        Assert.Equal(10, Übersicht.StichtagsSaldo(New Date(2024, 3, 3)))
+    End Sub
+
 End Class

@@ -246,6 +246,7 @@ Public Class PTCdok
             ' These fills must follow LoadDatabase because they read from Daten. Stammdaten
             ' must be filled before the filters below, which use Stammdaten.Jahr.
             Stammdaten.Fill(Daten)
+            _Jahr = Stammdaten.Jahr
             Standardwoche.Fill(Daten)
             Übersicht.Fill(Daten)
 
@@ -329,9 +330,8 @@ Public Class PTCdok
                 Antwort = MsgBox("Es sind Daten geändert worden. Möchten Sie die Änderungen speichern?", MsgBoxStyle.YesNo + MsgBoxStyle.Question)
                 'wenn Daten geändert, soll gefragt werden ob geändert werden soll
                 If Antwort = vbYes Then
-                    ' The result of Save is not checked; the data is cleared below even if
-                    ' Save returns False.
-                    Save()
+                    ' A failed save keeps the document open with its changes.
+                    If Save() = False Then Return False
                 End If
             End If
             'alle Klassevariablen freigeben
@@ -459,11 +459,13 @@ Public Class PTCdok
         Dim ErrorMsg As Exception
 
         Try
-            ' Clearing first makes the import replace the rows instead of adding to them. If
-            ' ReadXml then fails, the table stays empty and False is returned. An unknown
-            ' table name yields Nothing, and the resulting exception also ends in False.
+            ' The file is read into a copy first, so a failed read keeps the rows. Clearing then
+            ' makes the import replace the rows instead of adding to them. An unknown table
+            ' name yields Nothing, and the resulting exception also ends in False.
+            Dim Import As DataSet = Daten.Clone()
+            Import.Tables(Tabelle).ReadXml(MyDBFile(Tabelle, Pfad, ".xml"))
             Daten.Tables(Tabelle).Clear()
-            Daten.Tables(Tabelle).ReadXml(MyDBFile(Tabelle, Pfad, ".xml"))
+            Daten.Tables(Tabelle).Merge(Import.Tables(Tabelle))
             Return True
         Catch ErrorMsg
             If _Debug = True Then

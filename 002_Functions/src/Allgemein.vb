@@ -7,11 +7,10 @@ Public Module Allgemein
     ''' <param name="Pause">Pause-Verbrauch in Stunden</param>
     Public Function Sollcheck(ByVal Beginn As String, ByVal Ende As String, ByVal Soll As Double, ByVal Pause As Double) As Boolean
 
-        ' The date part is the first ten characters of today's date text, so parsing depends on a
-        ' culture whose short date is ten characters long. Only the time of day affects the
-        ' difference.
-        Dim BD As Date = Date.Parse(Now.Date.ToString.Substring(0, 10) & " " & Beginn)
-        Dim ED As Date = Date.Parse(Now.Date.ToString.Substring(0, 10) & " " & Ende)
+        ' The date part is today's short date text in the current culture. Only the time of day
+        ' affects the difference.
+        Dim BD As Date = Date.Parse(Now.Date.ToShortDateString & " " & Beginn)
+        Dim ED As Date = Date.Parse(Now.Date.ToShortDateString & " " & Ende)
         ' Target plus break in minutes. For example, Soll 8 and Pause 0.5 give 510, which matches
         ' 07:30 to 16:00.
         Dim Diff As Double = (Soll * 60) + (Pause * 60)
@@ -53,7 +52,7 @@ Public Module Allgemein
         Select Case Zeitraum
             Case "Januar"
 
-                Return "Datum >= #01.01." & Jahr & "# AND Datum <= #01.31." & Jahr & "#"
+                Return "Datum >= #01.01." & Jahr & "# AND Datum < #02.01." & Jahr & "#"
 
             Case "Februar"
 
@@ -63,47 +62,47 @@ Public Module Allgemein
 
             Case "März"
 
-                Return "Datum >= #03.01." & Jahr & "# AND Datum <= #03.31." & Jahr & "#"
+                Return "Datum >= #03.01." & Jahr & "# AND Datum < #04.01." & Jahr & "#"
 
             Case "April"
 
-                Return "Datum >= #04.01." & Jahr & "# AND Datum <= #04.30." & Jahr & "#"
+                Return "Datum >= #04.01." & Jahr & "# AND Datum < #05.01." & Jahr & "#"
 
             Case "Mai"
 
-                Return "Datum >= #05.01." & Jahr & "# AND Datum <= #05.31." & Jahr & "#"
+                Return "Datum >= #05.01." & Jahr & "# AND Datum < #06.01." & Jahr & "#"
 
             Case "Juni"
 
-                Return "Datum >= #06.01." & Jahr & "# AND Datum <= #06.30." & Jahr & "#"
+                Return "Datum >= #06.01." & Jahr & "# AND Datum < #07.01." & Jahr & "#"
 
             Case "Juli"
 
-                Return "Datum >= #07.01." & Jahr & "# AND Datum <= #07.31." & Jahr & "#"
+                Return "Datum >= #07.01." & Jahr & "# AND Datum < #08.01." & Jahr & "#"
 
             Case "August"
 
-                Return "Datum >= #08.01." & Jahr & "# AND Datum <= #08.31." & Jahr & "#"
+                Return "Datum >= #08.01." & Jahr & "# AND Datum < #09.01." & Jahr & "#"
 
             Case "September"
 
-                Return "Datum >= #09.01." & Jahr & "# AND Datum <= #09.30." & Jahr & "#"
+                Return "Datum >= #09.01." & Jahr & "# AND Datum < #10.01." & Jahr & "#"
 
             Case "Oktober"
 
-                Return "Datum >= #10.01." & Jahr & "# AND Datum <= #10.31." & Jahr & "#"
+                Return "Datum >= #10.01." & Jahr & "# AND Datum < #11.01." & Jahr & "#"
 
             Case "November"
 
-                Return "Datum >= #11.01." & Jahr & "# AND Datum <= #11.30." & Jahr & "#"
+                Return "Datum >= #11.01." & Jahr & "# AND Datum < #12.01." & Jahr & "#"
 
             Case "Dezember"
 
-                Return "Datum >= #12.01." & Jahr & "# AND Datum <= #12.31." & Jahr & "#"
+                Return "Datum >= #12.01." & Jahr & "# AND Datum < #01.01." & (CInt(Jahr) + 1) & "#"
 
             Case Else
 
-                Return "Datum >= #01.01." & Jahr & "# AND Datum <= #12.31." & Jahr & "#"
+                Return "Datum >= #01.01." & Jahr & "# AND Datum < #01.01." & (CInt(Jahr) + 1) & "#"
         End Select
 
     End Function
@@ -348,11 +347,11 @@ Public Module Allgemein
 
         Dim Stunden As Integer = Dezimalzeit * 60
         Dim Rest As Integer
-        ' Integer division binds looser than multiplication, so this yields whole hours. For
+        ' Stunden holds the rounded minutes, which give the whole hours and the rest. For
         ' example, 7.75 gives 465 minutes, 7 hours, and Rest 45.
-        Dim Minuten As Integer = Dezimalzeit * 60 \ 60
+        Dim Minuten As Integer = Stunden \ 60
 
-        Rest = (Dezimalzeit * 60) Mod 60
+        Rest = Stunden Mod 60
 
         Return Minuten.ToString & " Stunden und " & Rest.ToString & " Minuten"
 
@@ -362,30 +361,31 @@ Public Module Allgemein
     Public Function Zeitstempel() As String
 
         Dim Back As String
+        Dim Jetzt As Date = Now
 
         ' Each part is padded to two digits, so the stamp is always six characters in 24-hour
         ' form.
-        If CInt(Now.Hour.ToString) < 10 Then
+        If CInt(Jetzt.Hour.ToString) < 10 Then
 
-            Back = "0" & Now.Hour.ToString
+            Back = "0" & Jetzt.Hour.ToString
 
-        Else : Back = Now.Hour.ToString
-
-        End If
-
-        If CInt(Now.Minute.ToString) < 10 Then
-
-            Back &= "0" & Now.Minute.ToString
-
-        Else : Back &= Now.Minute.ToString
+        Else : Back = Jetzt.Hour.ToString
 
         End If
 
-        If CInt(Now.Second.ToString) < 10 Then
+        If CInt(Jetzt.Minute.ToString) < 10 Then
 
-            Back &= "0" & Now.Second.ToString
+            Back &= "0" & Jetzt.Minute.ToString
 
-        Else : Back &= Now.Second.ToString
+        Else : Back &= Jetzt.Minute.ToString
+
+        End If
+
+        If CInt(Jetzt.Second.ToString) < 10 Then
+
+            Back &= "0" & Jetzt.Second.ToString
+
+        Else : Back &= Jetzt.Second.ToString
 
         End If
 

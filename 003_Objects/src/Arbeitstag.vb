@@ -115,10 +115,10 @@ Public Class Arbeitstag
             If value = Nothing Then
                 value = 0
             End If
-            If _Korrektur <> value Then
+            ' Stored rounded to two decimals and compared after rounding, like Pause.
+            If _Korrektur <> Math.Round(value, 2) Then
                 _HasChanges = True
             End If
-            ' Stored rounded to two decimals.
             _Korrektur = Math.Round(value, 2)
         End Set
     End Property
@@ -289,21 +289,23 @@ Public Class Arbeitstag
 
     Public Function BeginNow() As Boolean
         ' The hour is not padded and the minute is, for example "9:07".
-        Dim Time As String = Now.Hour & ":"
-        If Now.Minute < 10 Then
-            Time = Time & "0" & Now.Minute
+        Dim Jetzt As Date = Now
+        Dim Time As String = Jetzt.Hour & ":"
+        If Jetzt.Minute < 10 Then
+            Time = Time & "0" & Jetzt.Minute
         Else
-            Time = Time & Now.Minute
+            Time = Time & Jetzt.Minute
         End If
         Beginn = Time
     End Function
 
     Public Function EndNow() As Boolean
-        Dim Time As String = Now.Hour & ":"
-        If Now.Minute < 10 Then
-            Time = Time & "0" & Now.Minute
+        Dim Jetzt As Date = Now
+        Dim Time As String = Jetzt.Hour & ":"
+        If Jetzt.Minute < 10 Then
+            Time = Time & "0" & Jetzt.Minute
         Else
-            Time = Time & Now.Minute
+            Time = Time & Jetzt.Minute
         End If
         Ende = Time
     End Function
@@ -358,6 +360,9 @@ Public Class Arbeitstag
                     Zeile.Item("NeuBemerkung") = Me.Bemerkung
                     Zeile.Item("AltFaktor") = ZeileItem.Row.Item("Faktor")
                     Zeile.Item("NeuFaktor") = Me.Faktor
+                    ' Recomputed from the current values, not taken from the stored field, and
+                    ' before any field is written: a time that does not parse throws here.
+                    Dim NeueDifferenz As Double = Me.Differenz
                     'Filtern und bearbeiten.
                     ZeileItem.BeginEdit()
                     ZeileItem.Row.Item("Beginn") = Me.Beginn
@@ -367,8 +372,7 @@ Public Class Arbeitstag
                     ZeileItem.Row.Item("Faktor") = Me.Faktor
                     ZeileItem.Row.Item("Bemerkung") = Me.Bemerkung
                     ZeileItem.Row.Item("Pause") = _Pause
-                    ' Recomputed from the current values, not taken from the stored field.
-                    ZeileItem.Row.Item("Differenz") = Me.Differenz
+                    ZeileItem.Row.Item("Differenz") = NeueDifferenz
                     ZeileItem.EndEdit()
                     'Protokoll schreiben
                     If Log = True Then

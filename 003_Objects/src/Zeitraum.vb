@@ -80,10 +80,9 @@ Public Class Zeitraum
         Dim EndeKurz As New Date(Ende.Year, Ende.Month, Ende.Day)
         Dim Text As String
 
-        ' Takes the first 10 characters of the culture's date text, which fits a format such as
-        ' dd.MM.yyyy.
-        Text = "Möchten Sie wirklich für den Zeitraum vom " & StartKurz.Date.ToString.Substring(0, 10)
-        Text &= " bis zum " & EndeKurz.Date.ToString.Substring(0, 10)
+        ' The culture's short date text, such as dd.MM.yyyy.
+        Text = "Möchten Sie wirklich für den Zeitraum vom " & StartKurz.Date.ToShortDateString
+        Text &= " bis zum " & EndeKurz.Date.ToShortDateString
 
         Select Case Me.Aktion
             Case "Freizeitausgleich"

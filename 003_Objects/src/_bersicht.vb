@@ -64,9 +64,10 @@ Public Class Übersicht
         Get
             Try
                 ' Sum of all daily differences plus the opening overtime from the master data.
-                Dim Ergebnis = _Dokument.Tables("Daten").Compute("Sum(Differenz)", Nothing) + _Dokument.Tables("Stammdaten").Compute("Sum(Überstunden)", Nothing)
+                Dim Ergebnis = _Dokument.Tables("Daten").Compute("Sum(Differenz)", Nothing)
 
                 If IsDBNull(Ergebnis) Then Ergebnis = 0
+                Ergebnis += _Dokument.Tables("Stammdaten").Compute("Sum(Überstunden)", Nothing)
                 Return Math.Round(CDbl(Ergebnis), 2)
             Catch
                 Return 0
@@ -76,11 +77,12 @@ Public Class Übersicht
     Public ReadOnly Property StichtagsSaldo(ByVal Datum As Date) As Double
         Get
             Dim dv As New DataView(_Dokument.Tables("Daten"))
-            MsgBox(Allgemein.DateFilter(Datum.AddDays(1), False))
             Try
-                Dim Ergebnis = _Dokument.Tables("Daten").Compute("Sum(Differenz)", Nothing) + _Dokument.Tables("Stammdaten").Compute("Sum(Überstunden)", Nothing)
+                ' Differences up to and including the given day, plus the opening overtime.
+                Dim Ergebnis = _Dokument.Tables("Daten").Compute("Sum(Differenz)", Allgemein.DateFilter(Datum.Date, True))
 
                 If IsDBNull(Ergebnis) Then Ergebnis = 0
+                Ergebnis += _Dokument.Tables("Stammdaten").Compute("Sum(Überstunden)", Nothing)
                 Return Math.Round(CDbl(Ergebnis), 2)
             Catch
                 Return 0

@@ -69,7 +69,8 @@ Partial Public Class frmDokument
 		If Not MyDoc.Load(Dateiname(Dokument),Dateipfad(Dokument),Kennwort) Then
 			' The message shows the full path as given, so the user can see which file failed.
 			MsgBox("Das Dokument '" & Dokument & "' konnte nicht geöffnet werden.",MsgBoxStyle.Critical)
-			Close
+			' Closed once it is shown: Close before the window exists would dispose the form.
+			AddHandler Load, Sub() Close()
 		End If
 	End Sub
 End Class

@@ -306,10 +306,9 @@ Partial Public Class frmDokument
         End If
 
         If MyDoc.Stammdaten.Jahr = Now.Year Then ProCalendar.SetDate(Now.Date)
-        ' Only the first ten characters of the calendar date are passed, so the text of GetDatum
-        ' must begin with the full date. When the document year is not the current year, the
-        ' calendar keeps the date it already had.
-        GetArbeitstag(ProCalendar.GetDatum.ToString.Substring(0, 10))
+        ' Only the date text of the calendar date is passed. When the document year is not the
+        ' current year, the calendar keeps the date it already had.
+        GetArbeitstag(ProCalendar.GetDatum.ToShortDateString)
         lblTagesdatum.Text = MeinArbeitstag.Wochentag & ", " & MeinArbeitstag.Datum
 
         ' The checks run in order, and a later match replaces the image set by an earlier one.

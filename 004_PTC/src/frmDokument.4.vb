@@ -153,8 +153,11 @@ Partial Public Class frmDokument
         ' would lose the last edits.
         SetArbeitstag()
 
-
-        MyDoc.Close()
+        ' A failed save on closing keeps the window and the document open.
+        If MyDoc.Close() = False Then
+            e.Cancel = True
+            Exit Sub
+        End If
 
         ' This ends the whole application, including any other open windows such as the year
         ' overview or the error log. Application.Exit raises this event again for every open
@@ -186,6 +189,7 @@ Partial Public Class frmDokument
         MyDoc.CreateReport()
         frm.MyReportViewer.LocalReport.ReportEmbeddedResource = "PTC.Jahresbericht.rdlc"
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     '' Öffnet den Report des aktuellen Monats
@@ -193,6 +197,7 @@ Partial Public Class frmDokument
         Dim frm As New frmReport(ProCalendar.GetMonat)
         MyDoc.CreateReport()
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
 #End Region
@@ -393,7 +398,7 @@ Partial Public Class frmDokument
             Dim frm As New frmFehlerprotokoll
             frm.Show()
         Else
-            frmFehlerprotokoll.Activate()
+            Application.OpenForms("frmFehlerprotokoll").Activate()
         End If
     End Sub
     ''' <summary>
@@ -434,11 +439,11 @@ Partial Public Class frmDokument
                 ' Any tab text not listed above, including the January tab, reads from DGVJanuar.
                 Case Else : tmp = DGVJanuar.CurrentCell.RowIndex : datum = DGVJanuar.Item("Datum", tmp).Value
             End Select
-            ' If no cell is selected or the Datum cell cannot be converted, the exception is
-            ' swallowed. AktuellerArbeitstag then keeps the day loaded before, and the calling
-            ' menu handler updates that day.
             AktuellerArbeitstag.Fill(MyDoc.Daten, DateFilter(CDate(datum), False), MyDoc.Standardwoche)
         Catch ex As Exception
+            ' No cell selected or a Datum cell that cannot be converted: an empty day, which
+            ' matches no row, so the calling menu handler changes nothing.
+            AktuellerArbeitstag = New Objects.Arbeitstag
 
         End Try
     End Sub
@@ -512,7 +517,7 @@ Partial Public Class frmDokument
             frm.lblTitel.Text = "Jahresübersicht " & MyDoc.Stammdaten.Jahr
             frm.Show()
         Else
-            frmPlan.Activate()
+            Application.OpenForms("frmPlan").Activate()
         End If
     End Sub
 

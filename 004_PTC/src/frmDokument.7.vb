@@ -28,7 +28,7 @@ Partial Public Class frmDokument
             Case "Bearbeiten"
                 ' Der Tag des Kalenders wird angezeigt, so öffnen Jahresübersicht und
                 ' Fehlerprotokoll einen Tag.
-                GetArbeitstag(ProCalendar.GetDatum.ToString.Substring(0, 10))
+                GetArbeitstag(ProCalendar.GetDatum.ToShortDateString)
         End Select
     End Sub
 #End Region
@@ -56,6 +56,8 @@ Partial Public Class frmDokument
     '' Schließt das offene Dokument und lädt das angegebene (Öffnen, neues Dokument).
     Private Sub DokumentLaden(ByVal Datenbank As String, ByVal Pfad As String, ByVal Kennwort As String)
         DokumentSchliessen()
+        ' Still loaded when saving on closing failed: the open document stays.
+        If MyDoc.Geladen Then Exit Sub
 
         If MyDoc.Load(Datenbank, Pfad, Kennwort) = False Then
             MsgBox("Das Dokument konnte nicht geladen werden.", MsgBoxStyle.Critical)
@@ -127,7 +129,7 @@ Partial Public Class frmDokument
     '' Schreibt den angezeigten Tag und zeigt den gewählten Tag an.
     Private Sub ProCalendar_DateChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DateRangeEventArgs) Handles ProCalendar.DateChanged
         SetArbeitstag()
-        GetArbeitstag(ProCalendar.GetDatum.ToString.Substring(0, 10))
+        GetArbeitstag(ProCalendar.GetDatum.ToShortDateString)
     End Sub
 
     '' Die Tagesbuttons setzen nur den Kalender, DateChanged wechselt den Tag.
@@ -195,7 +197,7 @@ Partial Public Class frmDokument
         ErrorProvider.SetIconPadding(sender, 3)
         Try
             ' Wie Arbeitstag.Ist: die Uhrzeit hinter einem Datum gelesen.
-            If Not sender.Text = Nothing Then DateTime.Parse(Now.Date.ToString.Substring(0, 10) & " " & sender.Text)
+            If Not sender.Text = Nothing Then DateTime.Parse(Now.Date.ToShortDateString & " " & sender.Text)
             ErrorProvider.SetError(sender, "")
         Catch ex As FormatException
             ErrorProvider.SetError(sender, "Die eingegebene Uhrzeit ist ungültig.")

@@ -8,6 +8,10 @@ Public Class frmKonvertierung
     End Sub
 
     Private Sub btnEnde_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEnde.Click
+        ' Fields that never had the focus were never validated.
+        For Each Feld As Object In {txtNachname, txtVorname, txtFirma}
+            Textfelder_Validating(Feld, Nothing)
+        Next
         ' Must match ErrorCheck's success string exactly.
         If ErrorCheck() = "keine Fehler" Then
             Me.DialogResult = Windows.Forms.DialogResult.OK
@@ -31,8 +35,7 @@ Public Class frmKonvertierung
         Dim errorvorhanden As Boolean = False
         Dim Rueckgabe As String = "Ergebnis der Eingabeüberprüfung:" + vbCrLf
         For Each mycontrol As Windows.Forms.Control In New ArrayList(MyContentPanel.Controls)
-            ' Only errors already set by Textfelder_Validating count; the text is not re-read
-            ' here.
+            ' Only errors set by Textfelder_Validating count; the text is not re-read here.
             If MyErrorProvider.GetError(mycontrol) <> Nothing Then
                 Rueckgabe = Rueckgabe & mycontrol.Tag & " - " & MyErrorProvider.GetError(mycontrol) & vbCrLf
                 errorvorhanden = True

@@ -123,11 +123,11 @@ Partial Public Class frmNeu
             If Not objtxtbeginn.Text = Nothing And Not objtxtende.Text = Nothing Then
 
                 'Erfasste Starzuit in ein Dateformat umwandeln
-                dategeht = DateTime.Parse(Now.Date.ToString.Substring(0, 10) & " " & objtxtbeginn.Text)
+                dategeht = DateTime.Parse(Now.Date.ToShortDateString & " " & objtxtbeginn.Text)
                 ' Both times get today's date in front, so they fall on the same day and only the
                 ' time decides the order. Text that Parse can't read throws a FormatException,
                 ' which is handled below.
-                datekommt = DateTime.Parse(Now.Date.ToString.Substring(0, 10) & " " & objtxtende.Text)
+                datekommt = DateTime.Parse(Now.Date.ToShortDateString & " " & objtxtende.Text)
 
                 'Prüfen ob die Startzeit vor der Endzeit liegt
                 If DateDiff(DateInterval.Minute, dategeht, datekommt) < 0 Then

@@ -10,6 +10,8 @@ Public Class frmPlan
     ''' building the grid again.
     ''' </summary>
     Private Plantage As New Collection
+    ''' <summary>One font for every marked day, so refreshing creates no new fonts.</summary>
+    Private Fettschrift As New Font("Microsoft Sans Serif", 12, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
 
     Private Sub frmPlan_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -129,9 +131,10 @@ Public Class frmPlan
         Dim ToolTipText As String
 
         ToolTipText = MeinTag.Datum.Date.ToString("dddd") & ", " & MeinTag.Datum.Date.ToString("dd.MM.yyyy") & vbNewLine
-        ' The refresh reuses buttons, so the colour is reset first. Otherwise a day whose kind was
-        ' removed would keep its old colour.
+        ' The refresh reuses buttons, so colour and font are reset first. Otherwise a day whose
+        ' kind was removed would keep its old look.
         MeinButton.BackColor = Color.White
+        MeinButton.ResetFont()
 
         ' With Sunday as the first day, 1 is Sunday and 7 is Saturday. Weekends use the holiday
         ' colour, and a day kind set below overrides it.
@@ -143,7 +146,7 @@ Public Class frmPlan
 
             ToolTipText &= GetFunktion(MeinTag.Funktion)
 
-            MeinButton.Font = New Font("Microsoft Sans Serif", 12, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            MeinButton.Font = Fettschrift
             MeinButton.BackColor = Color.FromArgb(255, 255, 192, 128)
         End If
 
@@ -151,7 +154,7 @@ Public Class frmPlan
 
             ToolTipText &= GetFunktion(MeinTag.Funktion)
 
-            MeinButton.Font = New Font("Microsoft Sans Serif", 12, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            MeinButton.Font = Fettschrift
             MeinButton.BackColor = Color.LimeGreen
         End If
 
@@ -159,7 +162,7 @@ Public Class frmPlan
 
             ToolTipText &= GetFunktion(MeinTag.Funktion)
 
-            MeinButton.Font = New Font("Microsoft Sans Serif", 12, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            MeinButton.Font = Fettschrift
             MeinButton.BackColor = Color.LawnGreen
         End If
 
@@ -167,7 +170,7 @@ Public Class frmPlan
 
             ToolTipText &= GetFunktion(MeinTag.Funktion)
 
-            MeinButton.Font = New Font("Microsoft Sans Serif", 12, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            MeinButton.Font = Fettschrift
             MeinButton.BackColor = Color.Red
         End If
 
@@ -175,7 +178,7 @@ Public Class frmPlan
 
             ToolTipText &= GetFunktion(MeinTag.Funktion)
 
-            MeinButton.Font = New Font("Microsoft Sans Serif", 12, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+            MeinButton.Font = Fettschrift
             MeinButton.BackColor = Color.LightBlue
         End If
 

@@ -55,7 +55,7 @@ Public Class frmProtokoll
       BSProtokoll.DataMember = "Protokoll"
 
       '// Sortierung und Filterung
-      BSProtokoll.Filter = Allgemein.DateFilter(CDate(Me.MyKalender.SelectionRange.Start.Date.ToString.Substring(0, 10)), False)
+      BSProtokoll.Filter = Allgemein.DateFilter(CDate(Me.MyKalender.SelectionRange.Start.Date.ToShortDateString), False)
       ' Newest changes come first.
       BSProtokoll.Sort = "Geändert DESC"
 
@@ -164,7 +164,7 @@ Public Class frmProtokoll
       If BSProtokoll.DataSource Is Nothing Then Exit Sub
       ' Filter and sort must match those set in Load, or a date change would show the log
       ' differently from the first view.
-      BSProtokoll.Filter = Allgemein.DateFilter(CDate(Me.MyKalender.SelectionRange.Start.Date.ToString.Substring(0, 10)), False)
+      BSProtokoll.Filter = Allgemein.DateFilter(CDate(Me.MyKalender.SelectionRange.Start.Date.ToShortDateString), False)
       BSProtokoll.Sort = "Geändert DESC"
 
       DGVProtokoll.Refresh()
@@ -174,6 +174,7 @@ Public Class frmProtokoll
       ' The report gets the calendar's current date, not the grid rows.
       Dim MyReport As New frmReport(Me.MyKalender.SelectionRange.Start.Date, True)
       MyReport.ShowDialog()
+      MyReport.Dispose()
    End Sub
 
 #End Region
