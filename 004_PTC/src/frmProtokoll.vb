@@ -55,7 +55,7 @@ Public Class frmProtokoll
       BSProtokoll.DataMember = "Protokoll"
 
       '// Sortierung und Filterung
-      BSProtokoll.Filter = Allgemein.DateFilter(CDate(Me.MyKalender.SelectionRange.Start.Date.ToShortDateString), False)
+      BSProtokoll.Filter = Allgemein.DateFilter(Me.MyKalender.SelectionRange.Start.Date, False)
       ' Newest changes come first.
       BSProtokoll.Sort = "Geändert DESC"
 
@@ -164,7 +164,7 @@ Public Class frmProtokoll
       If BSProtokoll.DataSource Is Nothing Then Exit Sub
       ' Filter and sort must match those set in Load, or a date change would show the log
       ' differently from the first view.
-      BSProtokoll.Filter = Allgemein.DateFilter(CDate(Me.MyKalender.SelectionRange.Start.Date.ToShortDateString), False)
+      BSProtokoll.Filter = Allgemein.DateFilter(Me.MyKalender.SelectionRange.Start.Date, False)
       BSProtokoll.Sort = "Geändert DESC"
 
       DGVProtokoll.Refresh()
