@@ -18,7 +18,7 @@ Public Class proCalendar
             If _Datum = Nothing Then
                 Return MaxDate
             Else
-                Return (_Datum)
+                Return _Datum
             End If
         End Get
     End Property
@@ -58,7 +58,7 @@ Public Class proCalendar
 
     Public Property MaxDate() As Date
         Get
-            Return (MyKalender.MaxDate)
+            Return MyKalender.MaxDate
         End Get
         Set(ByVal Value As Date)
             Try
@@ -81,9 +81,8 @@ Public Class proCalendar
 
     Private Sub Kalender_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyKalender.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Left Then
-            ' Ticks are 100 ns, so a 500 ms double-click time allows 5,000,000 ticks. After a
-            ' raised double-click, the next click starts a new pair.
-            If (Not _LastClickRaisedDoubleClick AndAlso (Now.Ticks - _LastClickTime) <= ((SystemInformation.DoubleClickTime * 10000)) AndAlso (IsInDoubleClickArea(_LastClickPosition, System.Windows.Forms.Cursor.Position))) Then
+            ' After a raised double-click, the next click starts a new pair.
+            If Not _LastClickRaisedDoubleClick AndAlso (Now.Ticks - _LastClickTime) <= SystemInformation.DoubleClickTime * TimeSpan.TicksPerMillisecond AndAlso IsInDoubleClickArea(_LastClickPosition, System.Windows.Forms.Cursor.Position) Then
                 Me.OnDoubleClick(EventArgs.Empty)
                 _LastClickRaisedDoubleClick = True
                 RaiseEvent DoubleClick(sender, e)
@@ -98,7 +97,7 @@ Public Class proCalendar
     End Sub
 
     Private Function IsInDoubleClickArea(ByVal Point1 As Point, ByVal Point2 As Point) As Boolean
-        Return ((System.Math.Abs((Point1.X - Point2.X)) <= ((SystemInformation.DoubleClickSize.Width))) AndAlso (System.Math.Abs((Point1.Y - Point2.Y)) <= ((SystemInformation.DoubleClickSize.Height))))
+        Return System.Math.Abs(Point1.X - Point2.X) <= SystemInformation.DoubleClickSize.Width AndAlso System.Math.Abs(Point1.Y - Point2.Y) <= SystemInformation.DoubleClickSize.Height
     End Function
 
     Private Sub Kalender_DateChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DateRangeEventArgs) Handles MyKalender.DateChanged
