@@ -24,11 +24,8 @@ Partial Public Class frmNeu
         Dim objtxtpause As Object
 
         'Als Date für den Vergleich der Sollarbeitszeit
-        Dim dategeht As Date = New Date
-        Dim datekommt As Date = New Date
-
-        'Fehlervariable als FormateException
-        Dim Fehler As FormatException
+        Dim datebeginn As Date = New Date
+        Dim dateende As Date = New Date
 
         'SWITCH um die richtigen Textboxen einzutragen
         Select Case sender.name
@@ -123,14 +120,14 @@ Partial Public Class frmNeu
             If Not objtxtbeginn.Text = Nothing And Not objtxtende.Text = Nothing Then
 
                 'Erfasste Starzuit in ein Dateformat umwandeln
-                dategeht = DateTime.Parse(Now.Date.ToShortDateString & " " & objtxtbeginn.Text)
+                datebeginn = DateTime.Parse(Now.Date.ToShortDateString & " " & objtxtbeginn.Text)
                 ' Both times get today's date in front, so they fall on the same day and only the
                 ' time decides the order. Text that Parse can't read throws a FormatException,
                 ' which is handled below.
-                datekommt = DateTime.Parse(Now.Date.ToShortDateString & " " & objtxtende.Text)
+                dateende = DateTime.Parse(Now.Date.ToShortDateString & " " & objtxtende.Text)
 
                 'Prüfen ob die Startzeit vor der Endzeit liegt
-                If DateDiff(DateInterval.Minute, dategeht, datekommt) < 0 Then
+                If DateDiff(DateInterval.Minute, datebeginn, dateende) < 0 Then
                     ' Only a negative difference is an error. Equal times, for example 08:00 to
                     ' 08:00, give 0 minutes and go on to the Soll check.
                     MyErrorProvider.SetError(objtxtbeginn, "Die Uhrzeit für den Arbeitsbeginn muss vor dem Arbeitsende liegen.")
@@ -176,7 +173,6 @@ Partial Public Class frmNeu
 
             End If
         Catch ex As FormatException
-            Fehler = ex
             ' Both fields get the same message, since the handler doesn't tell which of the two
             ' times failed.
             MyErrorProvider.SetError(objtxtbeginn, "Eine der beiden eingegebene Uhrzeiten ist ungültig.")
