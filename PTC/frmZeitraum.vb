@@ -65,13 +65,9 @@ Public Class frmZeitraum
 
     Private Sub btnStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStart.Click
         'Aktion ausführen
-        Dim MyVal As Boolean
-
-        MyVal = MeinZeitraum.AktionStart(frmDokument.MyDoc.Daten, frmDokument.MyDoc.Standardwoche)
-
         ' The dialog closes only on success; on False it stays open with the chosen action and
         ' range.
-        If MyVal = True Then
+        If MeinZeitraum.AktionStart(frmDokument.MyDoc.Daten, frmDokument.MyDoc.Standardwoche) = True Then
             MsgBox("Die Aktion wurde erfolgreich ausgeführt.", MsgBoxStyle.Information, Nothing)
             Me.Close() ' Fenster schließen
         End If
