@@ -75,7 +75,7 @@ Public Class frmFehlerprotokoll
         DGVFehlerprotokoll.ResumeLayout()
     End Sub
 
-    Private Sub DGVFehlerprotokoll_CellContentDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGVFehlerprotokoll.CellDoubleClick
+    Private Sub DGVFehlerprotokoll_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGVFehlerprotokoll.CellDoubleClick
         ' Without entries there is no current cell, for example on a header double-click.
         If sender.CurrentCell Is Nothing Then Exit Sub
         Dim Zeile As Integer = sender.CurrentCell.RowIndex

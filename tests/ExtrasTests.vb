@@ -56,7 +56,7 @@ Public Class ExtrasTests
             Assert.Equal("Dienstag, 02.01.2024", Feld(Fenster, "lblTagesdatum").Text)
         End Using
         Using Leer As New frmFehlerprotokoll ' nicht geladen: keine Einträge; Doppelklick auf den Spaltenkopf
-            GetType(frmFehlerprotokoll).GetMethod("DGVFehlerprotokoll_CellContentDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Leer, {Feld(Leer, "DGVFehlerprotokoll"), New DataGridViewCellEventArgs(0, -1)})
+            GetType(frmFehlerprotokoll).GetMethod("DGVFehlerprotokoll_CellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Leer, {Feld(Leer, "DGVFehlerprotokoll"), New DataGridViewCellEventArgs(0, -1)})
         End Using
     End Sub
 
