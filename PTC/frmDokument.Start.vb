@@ -9,13 +9,12 @@ Partial Public Class frmDokument
     Private Sub Start()
 
         ' Names starting with b hold column widths in pixels. Names starting with i hold display
-        ' positions 0 to 10, with iID as the only width among them. Bemerkung gets no width and
-        ' fills the remaining space.
-        Dim iB, iID, bDatum, iDatum, bWochentag, iWochentag, bBeginn, iBeginn, bEnde, iEnde, bPause, iPause, bKorrektur, iKorrektur, bFaktor, iFaktor, bFunktion, iFunktion, bDifferenz, iDifferenz, iBemerkung As Integer
+        ' positions 0 to 10. Bemerkung gets no width and fills the remaining space.
+        Dim bID, iID, bDatum, iDatum, bWochentag, iWochentag, bBeginn, iBeginn, bEnde, iEnde, bPause, iPause, bKorrektur, iKorrektur, bFaktor, iFaktor, bFunktion, iFunktion, bDifferenz, iDifferenz, iBemerkung As Integer
         Dim btn As Object
 
-        iB = 0
-        iID = 30
+        bID = 30
+        iID = 0
         bDatum = 75
         iDatum = 1
         bWochentag = 90
@@ -99,8 +98,8 @@ Partial Public Class frmDokument
         ' "Daten" table. A missing column name gives Nothing here and fails.
         For Each DGV In MeineListen
             With DGV
-                .columns("ID").width = iID
-                .Columns("ID").DisplayIndex = iB
+                .columns("ID").width = bID
+                .Columns("ID").DisplayIndex = iID
                 .Columns("Datum").Width = bDatum
                 .Columns("Datum").DisplayIndex = iDatum
                 .Columns("Wochentag").Width = bWochentag
