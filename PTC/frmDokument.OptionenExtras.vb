@@ -36,7 +36,7 @@ Partial Public Class frmDokument
     ''' label. Returns the literal "keine Fehler" when no control has an error.
     ''' </summary>
     Private Function ErrorCheck() As String
-        Dim err As Boolean = False
+        Dim Fehler As Boolean = False
         Dim meldung As String = "Ergebnis der Eingabeüberprüfung:" & vbNewLine
         ' Über eine Kopie: unter Mono fügt GetError dem Panel je Feld ein Symbol-Steuerelement an.
         For Each ctrl As Windows.Forms.Control In New ArrayList(BearbeitenPanel.Controls)
@@ -44,10 +44,10 @@ Partial Public Class frmDokument
             ' compares equal to Nothing, so those controls are skipped.
             If Not ErrorProvider.GetError(ctrl) = Nothing Then
                 meldung = meldung & ctrl.Tag & " - " & ErrorProvider.GetError(ctrl) & vbNewLine
-                err = True
+                Fehler = True
             End If
         Next
-        If err Then
+        If Fehler Then
             Return meldung
         Else
             Return "keine Fehler"
@@ -209,9 +209,9 @@ Partial Public Class frmDokument
     Private Sub cbxFunktion_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbxFunktion.SelectedIndexChanged
         ' This expects an item to be selected. With none, SelectedItem is Nothing and ToString
         ' throws.
-        Dim txt As String = cbxFunktion.SelectedItem.ToString
+        Dim Funktion As String = cbxFunktion.SelectedItem.ToString
 
-        If (txt = "Feiertag") Then
+        If (Funktion = "Feiertag") Then
             txtFaktor.Text = MyDoc.Stammdaten.Feiertagsfaktor
             txtBeginn.ReadOnly = False
             txtEnde.ReadOnly = False
@@ -223,7 +223,7 @@ Partial Public Class frmDokument
             Else
                 txtSoll.Text = 0
             End If
-        ElseIf txt = "Freizeitausgleich" Then
+        ElseIf Funktion = "Freizeitausgleich" Then
             txtBeginn.Text = Nothing
             txtEnde.Text = Nothing
             txtBeginn.ReadOnly = True
@@ -232,7 +232,7 @@ Partial Public Class frmDokument
             txtIst.Text = 0
             txtPause.Text = 0
             txtPause.ReadOnly = True
-        ElseIf txt = "Krankheit" OrElse txt = "Urlaub" Then
+        ElseIf Funktion = "Krankheit" OrElse Funktion = "Urlaub" Then
             txtSoll.Text = 0
             txtBeginn.Text = Nothing
             txtEnde.Text = Nothing
@@ -406,15 +406,15 @@ Partial Public Class frmDokument
     ''' </summary>
     Public Function FormIsLoaded(ByVal Formular As String) As Boolean
 
-        Dim Ready As Boolean = False
+        Dim Gefunden As Boolean = False
 
         For Each frm As Form In Application.OpenForms
             If frm.Name.ToLower = Formular.ToLower Then
-                Ready = True
+                Gefunden = True
                 Exit For
             End If
         Next
-        Return Ready
+        Return Gefunden
     End Function
 #End Region
 
@@ -422,22 +422,22 @@ Partial Public Class frmDokument
     Private Sub ÜbersichtSelection()
         Try
             Dim datum As String
-            Dim tmp As Integer
+            Dim Zeile As Integer
 
             Select Case ÜbersichtsTab.SelectedTab.Text
-                Case "Februar" : tmp = DGVFebruar.CurrentCell.RowIndex : datum = DGVFebruar.Item("Datum", tmp).Value
-                Case "März" : tmp = DGVMärz.CurrentCell.RowIndex : datum = DGVMärz.Item("Datum", tmp).Value
-                Case "April" : tmp = DGVApril.CurrentCell.RowIndex : datum = DGVApril.Item("Datum", tmp).Value
-                Case "Mai" : tmp = DGVMai.CurrentCell.RowIndex : datum = DGVMai.Item("Datum", tmp).Value
-                Case "Juni" : tmp = DGVJuni.CurrentCell.RowIndex : datum = DGVJuni.Item("Datum", tmp).Value
-                Case "Juli" : tmp = DGVJuli.CurrentCell.RowIndex : datum = DGVJuli.Item("Datum", tmp).Value
-                Case "August" : tmp = DGVAugust.CurrentCell.RowIndex : datum = DGVAugust.Item("Datum", tmp).Value
-                Case "September" : tmp = DGVSeptember.CurrentCell.RowIndex : datum = DGVSeptember.Item("Datum", tmp).Value
-                Case "Oktober" : tmp = DGVOktober.CurrentCell.RowIndex : datum = DGVOktober.Item("Datum", tmp).Value
-                Case "November" : tmp = DGVNovember.CurrentCell.RowIndex : datum = DGVNovember.Item("Datum", tmp).Value
-                Case "Dezember" : tmp = DGVDezember.CurrentCell.RowIndex : datum = DGVDezember.Item("Datum", tmp).Value
+                Case "Februar" : Zeile = DGVFebruar.CurrentCell.RowIndex : datum = DGVFebruar.Item("Datum", Zeile).Value
+                Case "März" : Zeile = DGVMärz.CurrentCell.RowIndex : datum = DGVMärz.Item("Datum", Zeile).Value
+                Case "April" : Zeile = DGVApril.CurrentCell.RowIndex : datum = DGVApril.Item("Datum", Zeile).Value
+                Case "Mai" : Zeile = DGVMai.CurrentCell.RowIndex : datum = DGVMai.Item("Datum", Zeile).Value
+                Case "Juni" : Zeile = DGVJuni.CurrentCell.RowIndex : datum = DGVJuni.Item("Datum", Zeile).Value
+                Case "Juli" : Zeile = DGVJuli.CurrentCell.RowIndex : datum = DGVJuli.Item("Datum", Zeile).Value
+                Case "August" : Zeile = DGVAugust.CurrentCell.RowIndex : datum = DGVAugust.Item("Datum", Zeile).Value
+                Case "September" : Zeile = DGVSeptember.CurrentCell.RowIndex : datum = DGVSeptember.Item("Datum", Zeile).Value
+                Case "Oktober" : Zeile = DGVOktober.CurrentCell.RowIndex : datum = DGVOktober.Item("Datum", Zeile).Value
+                Case "November" : Zeile = DGVNovember.CurrentCell.RowIndex : datum = DGVNovember.Item("Datum", Zeile).Value
+                Case "Dezember" : Zeile = DGVDezember.CurrentCell.RowIndex : datum = DGVDezember.Item("Datum", Zeile).Value
                 ' Any tab text not listed above, including the January tab, reads from DGVJanuar.
-                Case Else : tmp = DGVJanuar.CurrentCell.RowIndex : datum = DGVJanuar.Item("Datum", tmp).Value
+                Case Else : Zeile = DGVJanuar.CurrentCell.RowIndex : datum = DGVJanuar.Item("Datum", Zeile).Value
             End Select
             AktuellerArbeitstag.Fill(MyDoc.Daten, DateFilter(CDate(datum), False), MyDoc.Standardwoche)
         Catch ex As Exception
