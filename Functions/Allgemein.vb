@@ -345,15 +345,15 @@ Public Module Allgemein
     ''' <param name="Dezimalzeit">Zeitangabe mit Dezimaltrennzeichen in Stunden</param>
     Public Function Uhrzeit(ByVal Dezimalzeit As Double) As String
 
-        Dim Stunden As Integer = Dezimalzeit * 60
+        Dim Minuten As Integer = Dezimalzeit * 60
         Dim Rest As Integer
-        ' Stunden holds the rounded minutes, which give the whole hours and the rest. For
+        ' The rounded minutes give the whole hours and the rest. For
         ' example, 7.75 gives 465 minutes, 7 hours, and Rest 45.
-        Dim Minuten As Integer = Stunden \ 60
+        Dim Stunden As Integer = Minuten \ 60
 
-        Rest = Stunden Mod 60
+        Rest = Minuten Mod 60
 
-        Return Minuten.ToString & " Stunden und " & Rest.ToString & " Minuten"
+        Return Stunden.ToString & " Stunden und " & Rest.ToString & " Minuten"
 
     End Function
 
