@@ -365,7 +365,7 @@ Public Module Allgemein
 
         ' Each part is padded to two digits, so the stamp is always six characters in 24-hour
         ' form.
-        If CInt(Jetzt.Hour.ToString) < 10 Then
+        If Jetzt.Hour < 10 Then
 
             Back = "0" & Jetzt.Hour.ToString
 
@@ -373,7 +373,7 @@ Public Module Allgemein
 
         End If
 
-        If CInt(Jetzt.Minute.ToString) < 10 Then
+        If Jetzt.Minute < 10 Then
 
             Back &= "0" & Jetzt.Minute.ToString
 
@@ -381,7 +381,7 @@ Public Module Allgemein
 
         End If
 
-        If CInt(Jetzt.Second.ToString) < 10 Then
+        If Jetzt.Second < 10 Then
 
             Back &= "0" & Jetzt.Second.ToString
 
