@@ -33,13 +33,10 @@ Public Class Übersicht
 				' Planned days are those neither left nor used yet, e.g. 35 total - 23 left - 8
 				' used = 4 planned.
 				Dim TageRest As Integer = TageMax + Tage - Resturlaub - TageGebucht
-				Dim sReturn As String
 
 				If IsDBNull(TageGebucht) Then TageGebucht = 0
 
-				sReturn = "Resturlaub: " & Resturlaub & " Tage (Urlaubstage: " & TageMax + Tage & " Tage / verbraucht: " & TageGebucht & " Tage / geplant: " & TageRest & " Tage)"
-
-				Return sReturn
+				Return "Resturlaub: " & Resturlaub & " Tage (Urlaubstage: " & TageMax + Tage & " Tage / verbraucht: " & TageGebucht & " Tage / geplant: " & TageRest & " Tage)"
 			Catch
 				' If the failure came before the master row was read, both totals here are still
 				' 0.
