@@ -198,7 +198,6 @@ Public Class PTCdok
             _Pfad = Pfad
             _Kennwort = Kennwort
             _Jahr = Stammdaten.Jahr
-            _Debug = Debug
             'verbindungsinfos setzen
             _Verbindung.Datenbank = _Datenbank
             _Verbindung.Pfad = _Pfad
@@ -235,7 +234,6 @@ Public Class PTCdok
             _Datenbank = Datenbank
             _Pfad = Pfad
             _Kennwort = Kennwort
-            _Debug = Debug
             'verbindungsinfos setzen
             Verbindung.Datenbank = _Datenbank
             Verbindung.Pfad = _Pfad
@@ -362,7 +360,6 @@ Public Class PTCdok
 
         Try
 
-            _Debug = Debug
             'verbindungsinfos setzen
             _Verbindung.Datenbank = _Datenbank
             _Verbindung.Pfad = _Pfad
@@ -393,7 +390,6 @@ Public Class PTCdok
             _Datenbank = Datenbank
             _Pfad = Pfad
             _Kennwort = Kennwort
-            _Debug = Debug
             'verbindungsinfos setzen
             _Verbindung.Datenbank = _Datenbank
             _Verbindung.Pfad = _Pfad
