@@ -329,7 +329,6 @@ Public Class Arbeitstag
     Public Function Update(ByRef Dokument As DataSet, ByVal Filter As String, Optional ByVal Tabelle As String = "Daten", Optional ByVal Log As Boolean = True) As Boolean
         Dim bindingsource As New BindingSource
         Try
-            _Debug = Me.Debug
             'Bindingsource zusammensetzen.
             bindingsource.DataSource = Dokument
             bindingsource.DataMember = Tabelle
@@ -399,7 +398,6 @@ Public Class Arbeitstag
         Dim bindingsource As New BindingSource
         Try
             'Bindingsource zusammensetzen.
-            _Debug = Me.Debug
             bindingsource.DataSource = Dokument
             bindingsource.DataMember = "Daten"
             bindingsource.Filter = Filter
@@ -471,7 +469,6 @@ Public Class Arbeitstag
     ''' </summary>
     Private Function Protokoll(ByRef Dokument As DataSet, ByVal Zeile As DataRow) As Boolean
         Try
-            _Debug = Me.Debug
             Zeile.Item("Geändert") = Now
             Zeile.Item("Datum") = _Datum
             Zeile.Item("Wochentag") = _Wochentag
