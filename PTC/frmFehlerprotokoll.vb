@@ -6,9 +6,6 @@ Public Class frmFehlerprotokoll
     Dim MeinFehlerprotokoll As New Objects.Fehlerprotokoll(frmDokument.MyDoc.Daten, frmDokument.MyDoc.Standardwoche)
 
     Private Sub frmFehlerprotokoll_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim ColPopID As Integer = 0
-        Dim ColPopName As Integer = 0
-
         Dim ColPopIcon As Integer = 1      'Error/Waring/Info
         Dim ColWidIcon As Integer = 30
         Dim ColPopDate As Integer = 2
